@@ -1,6 +1,5 @@
 Imports Xunit
 
-<Collection("Settings")>
 Public Class SettingsTests
 
     Public Sub New()
